@@ -1,0 +1,264 @@
+Module SlaveMouseCommon
+	
+	'declaraties 
+	Public vscrollbewaar As Boolean
+	Public running As Boolean
+	
+	Public currentactionnumber As Integer
+	
+	''' <summary>
+	''' Values 1 to 15 fit in four bits, as the trailing binary comments show. TOK_NOTHING and
+	''' TOK_RANJUM lie outside that range.
+	''' </summary>
+	Public Const TOK_WAIT As Integer = 1 '0001
+	Public Const TOK_LEFT_D As Integer = 2 '0010
+	Public Const TOK_RIGHT_D As Integer = 3 '0011
+	Public Const TOK_TREMBLE As Integer = 4 '0100
+	Public Const TOK_MOVEABS As Integer = 5 '0101
+	Public Const TOK_MIDDLE_D As Integer = 6 '0110
+	Public Const TOK_CLICK As Integer = 7 '0111
+	Public Const TOK_SPRING As Integer = 8 '1000
+	Public Const TOK_SPEED As Integer = 9 '1001
+	Public Const TOK_LEFT As Integer = 10 '1010
+	Public Const TOK_RIGHT As Integer = 11 '1011
+	Public Const TOK_MIDDLE As Integer = 12 '1100
+	Public Const TOK_LIFETIME As Integer = 13 '1101
+	Public Const TOK_TEXT As Integer = 14 '1110
+	Public Const TOK_ENTERTEXT As Integer = 15 '1111
+	Public Const TOK_NOTHING As Integer = 16 'meta
+	Public Const TOK_RANJUM As Integer = 17
+	
+	
+	''' <summary>
+	''' Parallel arrays: one entry per action number, and all of them share the same index.
+	''' </summary>
+	Public iksen(MAXACTIONS) As Integer
+	Public ijen(MAXACTIONS) As Integer
+	Public active(MAXACTIONS) As Integer
+	Public possib(MAXACTIONS) As String
+	Public tekst(MAXACTIONS) As String
+	Public interval(MAXACTIONS) As Integer
+	Public random(MAXACTIONS) As Integer
+	Public tremble(MAXACTIONS) As Integer
+	Public token(MAXACTIONS) As Integer
+	Public ranjum(MAXACTIONS) As Integer
+
+	Sub showhelp()
+		Dim vinpt As String
+		Dim crln As String
+		Dim tel As Integer
+		vinpt = ""
+		' Chr(10) is a bare line feed, used to break lines inside the label text.
+		crln = Chr(10)
+		tel = 1
+
+		Form2.Text = "Help"
+        Form2.Label2.Text = "Disclaimer:  THIS SOFTWARE COMES 'AS IS'. I CAN NOT BE HELD RESPONSIBLE FOR ANY DAMAGE OR" & " LOSS OF DATA CAUSED BY THIS PRODUCT DIRECTLY OR INDIRECTLY, WHATEVER THE NATURE OF THE DAMAGE."
+        Form2.Label3.Text = " "
+        Form2.Label1.Text = "Program actions by pushing the GET button, then click on desired position." & crln & "Change the time interval between clicks and the mouse action (left click, ... etc)." & crln & "Random means the interval lies in a random value between 1 and the interval chosen." & crln & "Tremble means the mouse makes small random moves in between actions." & crln & "Then change the action number and repeat your choise." & crln & crln & crln
+		' Modal, so the caller waits until the help dialog is closed.
+		Form2.ShowDialog()
+	End Sub
+
+	''' <summary>
+	''' Reads eleven values per slot for slots 0 to 9, in exactly the order CloseFile writes them.
+	''' Changing either routine breaks the file format. An empty name does nothing.
+	''' </summary>
+	Sub OpenFile(ByRef Filename As String)
+		'===================================================================================
+		'Name:          OpenFile()
+		'Purpose:       Opens a file CAUTION: Does NOT check for changes, call 
+		'               "Savechecker" first.
+		'Arguments:     Filename  - Name of file to open
+		'---------------------------------------------------------------------------------- 
+		Dim six As Integer
+		Dim minputStr As String
+
+		minputStr = ""
+
+		If Filename <> "" Then
+			On Error GoTo OpenError
+			six = FreeFile
+			FileOpen(six, Filename, OpenMode.Input)
+			Dim i As Integer
+			For i = 0 To 9
+				' The "sep" marker line is read and discarded.
+				Input(six, minputStr)
+				' The stored slot number is read into the loop counter itself.
+				Input(six, i)
+				Input(six, iksen(i))
+				Input(six, ijen(i))
+				Input(six, active(i))
+				Input(six, possib(i))
+				Input(six, tekst(i))
+				Input(six, interval(i))
+				Input(six, random(i))
+				Input(six, tremble(i))
+				Input(six, ranjum(i))
+			Next i
+			FileClose(six)
+			Exit Sub
+OpenError: 
+			MessageBox.Show("Error encountered while trying to open file, please retry.", "Text Editor", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+			FileClose(six)
+			Exit Sub
+		End If
+	End Sub
+
+	''' <summary>
+	''' Writes eleven lines per slot for slots 0 to 9, so slot 10 is never stored. On success,
+	''' Filename is set to "Untitled" through ByRef.
+	''' </summary>
+	Sub CloseFile(ByRef Filename As String)
+		'===================================================================================
+		'Name:          CloseFile()
+		'Purpose:       lijkt meer op een SaveFile, dus saveas
+		'--------------------------------------------------------------------------------
+		Dim six As Integer
+		Dim tel As Integer
+		On Error GoTo Closeerror
+		If Filename <> "" Then
+			If Dir(Filename) <> "" Then
+				
+				' Button2 makes No the default answer, so pressing Enter keeps the existing file.
+				Dim response As System.Windows.Forms.DialogResult = MessageBox.Show("Overwrite existing file?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+				If response = Windows.Forms.DialogResult.No Then
+					Exit Sub
+				End If
+			End If
+			six = FreeFile
+			FileOpen(six, Filename, OpenMode.Output)
+			For tel = 0 To 9
+				PrintLine(six, "sep")
+				PrintLine(six, tel)
+				PrintLine(six, iksen(tel))
+				PrintLine(six, ijen(tel))
+				PrintLine(six, active(tel))
+				PrintLine(six, possib(tel))
+				PrintLine(six, tekst(tel))
+				PrintLine(six, interval(tel))
+				PrintLine(six, random(tel))
+				PrintLine(six, tremble(tel))
+				PrintLine(six, ranjum(tel))
+			Next tel
+			FileClose(six)
+			Filename = "Untitled"
+		End If
+		Exit Sub
+Closeerror: 
+		MessageBox.Show("Error occurred while trying to close file, please retry.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		
+	End Sub
+
+	''' <summary>
+	''' Copies the form fields into slot nb. It does nothing while vscrollbewaar is set or playback
+	''' is running, and it always returns 0.
+	''' </summary>
+	Function bewaaraction(ByRef nb As Integer)
+		Dim wc As String
+		Dim commandocode As Integer
+		If vscrollbewaar Then
+			bewaaraction = 0
+			Exit Function
+		End If
+		If running Then
+			bewaaraction = 0
+			Exit Function
+		End If
+		wc = "bewaar action " & Str(nb)
+		If (nb >= 0 And nb <= TOK_LEFT) Then
+			iksen(nb) = CInt(Val(Form1.xpos.Text))
+			ijen(nb) = CInt(Val(Form1.ypos.Text))
+			active(nb) = CInt(Form1.activecheck.CheckState)
+			possib(nb) = Form1.possibilities.Text
+			tekst(nb) = Form1.tekstveld.Text
+			interval(nb) = CInt(Val(Form1.tijdveld.Text))
+			random(nb) = CInt(Form1.randomcheck.CheckState)
+			tremble(nb) = CInt(Form1.tremblecheck.CheckState)
+			' Random Jump distance comes from the same text field as the typed text. Val gives 25
+			' for "25" and 0 for non-numeric text.
+			ranjum(nb) = CInt(Val(Form1.tekstveld.Text))
+			Dim cv As String
+			cv = Form1.possibilities.Text
+			' If the label matches none of these, commandocode stays 0.
+			If (0 = String.Compare(cv, "Nothing")) Then commandocode = TOK_NOTHING
+			If (0 = String.Compare(cv, "Left Click")) Then commandocode = TOK_LEFT
+			If (0 = String.Compare(cv, "Right Click")) Then commandocode = TOK_RIGHT
+			If (0 = String.Compare(cv, "Middle Click")) Then commandocode = TOK_MIDDLE
+			If (0 = String.Compare(cv, "Left Double Click")) Then commandocode = TOK_LEFT_D
+			If (0 = String.Compare(cv, "Right Double Click")) Then commandocode = TOK_RIGHT_D
+			If (0 = String.Compare(cv, "Middle Double Click")) Then commandocode = TOK_MIDDLE_D
+			If (0 = String.Compare(cv, "Write text")) Then commandocode = TOK_TEXT
+			If (0 = String.Compare(cv, "Random Jump")) Then commandocode = TOK_RANJUM
+			token(nb) = commandocode
+			
+		End If
+		bewaaraction = 0
+	End Function
+
+	Function displayaction(ByRef nb As Integer)
+		Dim wc As String
+		wc = "display action " & Str(nb)
+		If (nb >= 0 And nb <= TOK_LEFT) Then
+			Form1.xpos.Text = CStr(iksen(nb))
+			Form1.ypos.Text = CStr(ijen(nb))
+			Form1.activecheck.CheckState = CType(active(nb), System.Windows.Forms.CheckState)
+			Form1.possibilities.Text = possib(nb)
+			Form1.tekstveld.Text = tekst(nb)
+			Form1.tijdveld.Text = CStr(interval(nb))
+			Form1.randomcheck.CheckState = CType(random(nb), System.Windows.Forms.CheckState)
+			Form1.tremblecheck.CheckState = CType(tremble(nb), System.Windows.Forms.CheckState)
+			Form1.actionnumber.Text = CStr(nb)
+			' Both Write text and Random Jump use the text field, so it is shown for either.
+			If (0 = String.Compare(Form1.possibilities.Text, "Write text")) Then
+				Form1.tekstveld.Visible = True
+				Form1.Frame4.Text = "What to do ?                    /         Text"
+			Else
+                If (0 = String.Compare(Form1.possibilities.Text, "Random Jump")) Then
+                    Form1.tekstveld.Visible = True
+                    Form1.Frame4.Text = "How far ?"
+                Else
+
+                    Form1.tekstveld.Visible = False
+                    Form1.Frame4.Text = "What to do ? "
+                End If
+			End If
+		End If
+		displayaction = 0
+	End Function
+
+	Function zetstatus(ByRef cs As String)
+		Form1.statuslabel.Text = cs
+		zetstatus = 0
+	End Function
+	''' <summary>
+	''' Clears running, stops the timer, redisplays the current slot and re-enables editing.
+	''' </summary>
+	Function dostop()
+			running = False
+            Form1.startbutton.Text = "Start Automatic Movement"
+            Call zetstatus("Automation stopped")
+            
+            Form1.Timer1.Enabled = False
+			displayaction(currentactionnumber) 'show all settings
+            zetgreyonoff(True)
+			dostop = 0
+	End Function
+	''' <summary>
+	''' True unlocks the editing controls and menus; False locks them.
+	''' </summary>
+	Sub zetgreyonoff(ByRef flag As Boolean)
+		Form1.Frame1.Enabled = flag
+		Form1.mnuFile.Enabled = flag
+		Form1.Help.Enabled = flag
+		Form1.xpos.Enabled = flag
+		Form1.ypos.Enabled = flag
+		Form1.activecheck.Enabled = flag
+		Form1.possibilities.Enabled = flag
+		Form1.tekstveld.Enabled = flag
+		Form1.tijdveld.Enabled = flag
+		Form1.randomcheck.Enabled = flag
+		Form1.tremblecheck.Enabled = flag
+		Form1.getbutton.Enabled = flag
+	End Sub
+End Module
