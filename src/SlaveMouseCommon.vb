@@ -261,4 +261,15 @@ Closeerror:
 		Form1.tremblecheck.Enabled = flag
 		Form1.getbutton.Enabled = flag
 	End Sub
+	
+	''' <summary>
+	''' The program's website. Its real address is not in the sources: this one points at this machine.
+	''' </summary>
+	Public Const WEBSITE As String = "http://localhost/"
+	
+	Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+	
+	Sub naarwebsite(ByVal hwnd As Integer)
+		ShellExecute(hwnd, "open", WEBSITE, "", "", 1)
+	End Sub
 End Module
