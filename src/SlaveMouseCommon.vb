@@ -272,4 +272,56 @@ Closeerror:
 	Sub naarwebsite(ByVal hwnd As Integer)
 		ShellExecute(hwnd, "open", WEBSITE, "", "", 1)
 	End Sub
+	
+	Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Integer, ByVal dx As Integer, ByVal dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As Integer)
+	Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As Integer)
+	Declare Function VkKeyScan Lib "user32" Alias "VkKeyScanA" (ByVal ch As Char) As Short
+	
+	''' <summary>
+	''' Moves the mouse to slot nb's position and does the action that token(nb) holds.
+	''' </summary>
+	Sub doeactie(ByVal nb As Integer)
+		Dim afstand As Integer
+		System.Windows.Forms.Cursor.Position = New System.Drawing.Point(iksen(nb), ijen(nb))
+		Select Case token(nb)
+			Case TOK_LEFT : klik(&H2, 1)
+			Case TOK_RIGHT : klik(&H8, 1)
+			Case TOK_MIDDLE : klik(&H20, 1)
+			Case TOK_LEFT_D : klik(&H2, 2)
+			Case TOK_RIGHT_D : klik(&H8, 2)
+			Case TOK_MIDDLE_D : klik(&H20, 2)
+			Case TOK_TEXT : typ(tekst(nb))
+			Case TOK_RANJUM
+				afstand = 2 * ranjum(nb) + 1
+				System.Windows.Forms.Cursor.Position = New System.Drawing.Point(iksen(nb) - ranjum(nb) + Int(Rnd() * afstand), ijen(nb) - ranjum(nb) + Int(Rnd() * afstand))
+		End Select
+	End Sub
+	
+	''' <summary>
+	''' Presses and releases a mouse button keer times: neer is its MOUSEEVENTF_ down flag, and the up flag is twice that.
+	''' </summary>
+	Sub klik(ByVal neer As Integer, ByVal keer As Integer)
+		Dim tel As Integer
+		For tel = 1 To keer
+			mouse_event(neer, 0, 0, 0, 0)
+			mouse_event(neer * 2, 0, 0, 0, 0)
+		Next tel
+	End Sub
+	
+	''' <summary>
+	''' Types woord key by key, with shift (VK_SHIFT) where VkKeyScan asks for it; a character without a key is left out.
+	''' </summary>
+	Sub typ(ByVal woord As String)
+		Dim tel As Integer
+		Dim toets As Short
+		For tel = 1 To Len(woord)
+			toets = VkKeyScan(GetChar(woord, tel))
+			If toets <> -1 Then
+				If (toets And &H100) <> 0 Then keybd_event(&H10, 0, 0, 0)
+				keybd_event(toets And &HFF, 0, 0, 0)
+				keybd_event(toets And &HFF, 0, 2, 0)
+				If (toets And &H100) <> 0 Then keybd_event(&H10, 0, 2, 0)
+			End If
+		Next tel
+	End Sub
 End Module

@@ -1,8 +1,38 @@
 Public Class Form1Tests
 
+	Public Sub New()
+		' Every test starts from empty slots on slot 0, as the program does.
+		ReDim iksen(MAXACTIONS), ijen(MAXACTIONS), active(MAXACTIONS), possib(MAXACTIONS), tekst(MAXACTIONS), interval(MAXACTIONS), random(MAXACTIONS), tremble(MAXACTIONS), token(MAXACTIONS), ranjum(MAXACTIONS)
+		currentactionnumber = 0
+		Form1.Show()
+	End Sub
+
+	' Programs a slot through Form1's fields, as a user does.
+	Private Sub vul(ByVal nb As Integer, ByVal x As Integer, ByVal y As Integer, ByVal wat As String, ByVal tekst As String, ByVal actief As Boolean)
+		Form1.VScroll1.Value = nb
+		Form1.xpos.Text = CStr(x)
+		Form1.ypos.Text = CStr(y)
+		Form1.possibilities.SelectedItem = wat
+		Form1.tekstveld.Text = tekst
+		Form1.tijdveld.Text = "30"
+		Form1.activecheck.CheckState = IIf(actief, CheckState.Checked, CheckState.Unchecked)
+	End Sub
+
+	' Plays for a while and gives the places the pointer was at, each once in a row.
+	Private Function speel(ByVal ms As Integer) As List(Of Point)
+		Dim gezien As New List(Of Point)
+		Dim tot As Date = Now.AddMilliseconds(ms)
+		Form1.startbutton.PerformClick()
+		Do While Now < tot
+			Application.DoEvents()
+			If gezien.Count = 0 OrElse gezien(gezien.Count - 1) <> Cursor.Position Then gezien.Add(Cursor.Position)
+		Loop
+		Form1.startbutton.PerformClick()
+		Return gezien
+	End Function
+
 	<Fact>
 	Public Sub EachSlotKeepsItsOwnFields()
-		Form1.Show()
 		Form1.VScroll1.Value = 1
 		Form1.xpos.Text = "200"
 		Form1.ypos.Text = "150"
@@ -19,6 +49,34 @@ Public Class Form1Tests
 		Assert.Equal("hi", Form1.tekstveld.Text)
 		Assert.True(Form1.activecheck.Checked)
 		Assert.Equal(TOK_TEXT, token(1))
+		Form1.Close()
+	End Sub
+
+	<Fact>
+	Public Sub StartPlaysTheActiveSlotsInTurnUntilStop()
+		vul(0, 100, 100, "Nothing", "", True)
+		vul(1, 200, 200, "Nothing", "", False)
+		vul(2, 300, 300, "Nothing", "", True)
+		Form1.VScroll1.Value = 1
+		Cursor.Position = New Point(5, 5)
+		Dim gezien As List(Of Point) = speel(300)
+		Assert.Equal({New Point(5, 5), New Point(100, 100), New Point(300, 300), New Point(100, 100)}, gezien.Take(4))
+		Assert.DoesNotContain(New Point(200, 200), gezien)
+		Assert.True(Form1.xpos.Enabled)
+		Assert.Equal("Automation stopped", Form1.statuslabel.Text)
+		Assert.Equal("200", Form1.ypos.Text)
+		Assert.False(Form1.activecheck.Checked)
+		Form1.Close()
+	End Sub
+
+	<Fact>
+	Public Sub RandomJumpLandsWithinItsDistance()
+		vul(0, 300, 300, "Random Jump", "20", True)
+		Cursor.Position = New Point(300, 300)
+		Dim gezien As List(Of Point) = speel(300)
+		Assert.True(gezien.Count > 1)
+		Assert.All(gezien, Sub(p) Assert.InRange(p.X, 280, 320))
+		Assert.All(gezien, Sub(p) Assert.InRange(p.Y, 280, 320))
 		Form1.Close()
 	End Sub
 End Class
