@@ -79,4 +79,25 @@ Public Class Form1Tests
 		Assert.All(gezien, Sub(p) Assert.InRange(p.Y, 280, 320))
 		Form1.Close()
 	End Sub
+
+	' A real click on the screen, through xdotool, and time for the form to take it.
+	Private Sub klik(ByVal plek As Point)
+		Process.Start("xdotool", "mousemove " & plek.X & " " & plek.Y & " click 1").WaitForExit()
+		Dim tot As Date = Now.AddMilliseconds(500)
+		Do While Now < tot
+			Application.DoEvents()
+		Loop
+	End Sub
+
+	<Fact>
+	Public Sub GetTakesTheNextClickOnTheScreen()
+		Form1.VScroll1.Value = 2
+		klik(Form1.PointToScreen(New Point(3, Form1.ClientSize.Height - 3)))
+		Assert.Equal(0, iksen(2))
+		Form1.getbutton.PerformClick()
+		klik(New Point(700, 600))
+		Assert.Equal(700, iksen(2))
+		Assert.Equal(600, ijen(2))
+		Form1.Close()
+	End Sub
 End Class
