@@ -18,6 +18,8 @@ Partial Class Form1
     Private components As System.ComponentModel.IContainer
     Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
     Public WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuOpen As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents Help As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents Frame1 As System.Windows.Forms.GroupBox
     Public WithEvents actionnumber As System.Windows.Forms.Label
@@ -46,6 +48,8 @@ Partial Class Form1
         Me.components = New System.ComponentModel.Container()
         Me.MainMenu1 = New System.Windows.Forms.MenuStrip()
         Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOpen = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuSaveAs = New System.Windows.Forms.ToolStripMenuItem()
         Me.Help = New System.Windows.Forms.ToolStripMenuItem()
         Me.Frame1 = New System.Windows.Forms.GroupBox()
         Me.actionnumber = New System.Windows.Forms.Label()
@@ -81,8 +85,19 @@ Partial Class Form1
         '
         'mnuFile
         '
+        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOpen, Me.mnuSaveAs})
         Me.mnuFile.Name = "mnuFile"
         Me.mnuFile.Text = "&File"
+        '
+        'mnuOpen
+        '
+        Me.mnuOpen.Name = "mnuOpen"
+        Me.mnuOpen.Text = "&Open..."
+        '
+        'mnuSaveAs
+        '
+        Me.mnuSaveAs.Name = "mnuSaveAs"
+        Me.mnuSaveAs.Text = "Save &As..."
         '
         'Help
         '

@@ -1,10 +1,14 @@
 Public Class Form1Tests
 
 	Public Sub New()
-		' Every test starts from empty slots on slot 0, as the program does.
-		ReDim iksen(MAXACTIONS), ijen(MAXACTIONS), active(MAXACTIONS), possib(MAXACTIONS), tekst(MAXACTIONS), interval(MAXACTIONS), random(MAXACTIONS), tremble(MAXACTIONS), token(MAXACTIONS), ranjum(MAXACTIONS)
+		leeg()
 		currentactionnumber = 0
 		Form1.Show()
+	End Sub
+
+	' Empties every slot, as they are when the program starts.
+	Private Sub leeg()
+		ReDim iksen(MAXACTIONS), ijen(MAXACTIONS), active(MAXACTIONS), possib(MAXACTIONS), tekst(MAXACTIONS), interval(MAXACTIONS), random(MAXACTIONS), tremble(MAXACTIONS), token(MAXACTIONS), ranjum(MAXACTIONS)
 	End Sub
 
 	' Programs a slot through Form1's fields, as a user does.
@@ -98,6 +102,25 @@ Public Class Form1Tests
 		klik(New Point(700, 600))
 		Assert.Equal(700, iksen(2))
 		Assert.Equal(600, ijen(2))
+		Form1.Close()
+	End Sub
+
+	<Fact>
+	Public Sub SavedSlotsComeBackWhenOpened()
+		Dim naam As String = System.IO.Path.GetTempFileName()
+		System.IO.File.Delete(naam)
+		vul(3, 200, 150, "Write text", "hi", True)
+		vul(10, 50, 60, "Left Click", "", True)
+		' (naam) passes a copy: CloseFile sets its argument to "Untitled".
+		CloseFile((naam))
+		leeg()
+		Form1.openslots(naam)
+		System.IO.File.Delete(naam)
+		Assert.Equal({200, 150, 1, 30}, {iksen(3), ijen(3), active(3), interval(3)})
+		Assert.Equal({"Write text", "hi"}, {possib(3), tekst(3)})
+		Assert.Equal(TOK_TEXT, token(3))
+		Assert.Equal(0, iksen(10))
+		Assert.Equal("10", Form1.actionnumber.Text)
 		Form1.Close()
 	End Sub
 End Class
