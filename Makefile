@@ -1,7 +1,7 @@
 # `make test` builds the stand-ins in stubs/, the program and its tests, and runs the tests under Xvfb.
 # `make run` starts the program with the stand-ins on LD_LIBRARY_PATH.
 STUBS = $(patsubst %.c,%.so,$(subst stubs/,stubs/lib,$(wildcard stubs/*.c)))
-XUNIT = $(HOME)/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+XUNIT = $(or $(NUGET_PACKAGES),$(HOME)/.nuget/packages)/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 export LD_LIBRARY_PATH = $(CURDIR)/stubs
 
 stubs/lib%.so: stubs/%.c

@@ -63,7 +63,7 @@ Public Class Form1Tests
 		vul(2, 300, 300, "Nothing", "", True)
 		Form1.VScroll1.Value = 1
 		Cursor.Position = New Point(5, 5)
-		Dim gezien As List(Of Point) = speel(300)
+		Dim gezien As List(Of Point) = speel(500)
 		Assert.Equal({New Point(5, 5), New Point(100, 100), New Point(300, 300), New Point(100, 100)}, gezien.Take(4))
 		Assert.DoesNotContain(New Point(200, 200), gezien)
 		Assert.True(Form1.xpos.Enabled)
@@ -77,7 +77,7 @@ Public Class Form1Tests
 	Public Sub RandomJumpLandsWithinItsDistance()
 		vul(0, 300, 300, "Random Jump", "20", True)
 		Cursor.Position = New Point(300, 300)
-		Dim gezien As List(Of Point) = speel(300)
+		Dim gezien As List(Of Point) = speel(500)
 		Assert.True(gezien.Count > 1)
 		Assert.All(gezien, Sub(p) Assert.InRange(p.X, 280, 320))
 		Assert.All(gezien, Sub(p) Assert.InRange(p.Y, 280, 320))
