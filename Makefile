@@ -10,7 +10,7 @@ stubs/lib%.so: stubs/%.c
 test: $(STUBS)
 	dotnet build src
 	dotnet build tests
-	xvfb-run -a -s "-screen 0 1280x1024x24" mono $(XUNIT) tests/bin/Debug/net48/SlaveMouseDemo.Tests.dll
+	xvfb-run -a -s "-noreset -screen 0 1280x1024x24" mono $(XUNIT) tests/bin/Debug/net48/SlaveMouseDemo.Tests.dll
 
 run: $(STUBS)
 	dotnet build src

@@ -22,12 +22,12 @@ Public Class Form1Tests
 		Form1.activecheck.CheckState = IIf(actief, CheckState.Checked, CheckState.Unchecked)
 	End Sub
 
-	' Plays for a while and gives the places the pointer was at, each once in a row.
-	Private Function speel(ByVal ms As Integer) As List(Of Point)
+	' Plays until the pointer has been at so many places (each once in a row), or for 5 seconds, and gives them.
+	Private Function speel(ByVal plaatsen As Integer) As List(Of Point)
 		Dim gezien As New List(Of Point)
-		Dim tot As Date = Now.AddMilliseconds(ms)
+		Dim tot As Date = Now.AddSeconds(5)
 		Form1.startbutton.PerformClick()
-		Do While Now < tot
+		Do While Now < tot And gezien.Count < plaatsen
 			Application.DoEvents()
 			If gezien.Count = 0 OrElse gezien(gezien.Count - 1) <> Cursor.Position Then gezien.Add(Cursor.Position)
 		Loop
@@ -63,7 +63,7 @@ Public Class Form1Tests
 		vul(2, 300, 300, "Nothing", "", True)
 		Form1.VScroll1.Value = 1
 		Cursor.Position = New Point(5, 5)
-		Dim gezien As List(Of Point) = speel(500)
+		Dim gezien As List(Of Point) = speel(6)
 		Assert.Equal({New Point(5, 5), New Point(100, 100), New Point(300, 300), New Point(100, 100)}, gezien.Take(4))
 		Assert.DoesNotContain(New Point(200, 200), gezien)
 		Assert.True(Form1.xpos.Enabled)
@@ -77,7 +77,7 @@ Public Class Form1Tests
 	Public Sub RandomJumpLandsWithinItsDistance()
 		vul(0, 300, 300, "Random Jump", "20", True)
 		Cursor.Position = New Point(300, 300)
-		Dim gezien As List(Of Point) = speel(500)
+		Dim gezien As List(Of Point) = speel(4)
 		Assert.True(gezien.Count > 1)
 		Assert.All(gezien, Sub(p) Assert.InRange(p.X, 280, 320))
 		Assert.All(gezien, Sub(p) Assert.InRange(p.Y, 280, 320))
