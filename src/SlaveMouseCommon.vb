@@ -147,6 +147,10 @@ OpenError:
 		Exit Sub
 Closeerror: 
 		MessageBox.Show("Error occurred while trying to close file, please retry.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+		' Closing writes what is still pending, so it can raise the same error again; the file is released all the same.
+		On Error GoTo -1
+		On Error Resume Next
+		FileClose(six)
 		
 	End Sub
 
