@@ -135,7 +135,8 @@ OpenError:
 				PrintLine(six, ijen(tel))
 				PrintLine(six, active(tel))
 				PrintLine(six, possib(tel))
-				PrintLine(six, tekst(tel))
+				' Input splits at commas, so a text that holds one is written in quotes; other texts stay plain, as a quote inside them would end a quoted one.
+				If InStr(tekst(tel), ",") > 0 Then WriteLine(six, tekst(tel)) Else PrintLine(six, tekst(tel))
 				PrintLine(six, interval(tel))
 				PrintLine(six, random(tel))
 				PrintLine(six, tremble(tel))

@@ -109,7 +109,7 @@ Public Class Form1Tests
 	Public Sub SavedSlotsComeBackWhenOpened()
 		Dim naam As String = System.IO.Path.GetTempFileName()
 		System.IO.File.Delete(naam)
-		vul(3, 200, 150, "Write text", "hi", True)
+		vul(3, 200, 150, "Write text", "hi, you", True)
 		vul(10, 50, 60, "Left Click", "", True)
 		' (naam) passes a copy: CloseFile sets its argument to "Untitled".
 		CloseFile((naam))
@@ -117,7 +117,7 @@ Public Class Form1Tests
 		Form1.openslots(naam)
 		System.IO.File.Delete(naam)
 		Assert.Equal({200, 150, 1, 30}, {iksen(3), ijen(3), active(3), interval(3)})
-		Assert.Equal({"Write text", "hi"}, {possib(3), tekst(3)})
+		Assert.Equal({"Write text", "hi, you"}, {possib(3), tekst(3)})
 		Assert.Equal(TOK_TEXT, token(3))
 		Assert.Equal(0, iksen(10))
 		Assert.Equal("10", Form1.actionnumber.Text)
