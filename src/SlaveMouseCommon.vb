@@ -171,7 +171,7 @@ Closeerror:
 			Exit Function
 		End If
 		wc = "bewaar action " & Str(nb)
-		If (nb >= 0 And nb <= TOK_LEFT) Then
+		If (nb >= 0 And nb <= MAXACTIONS) Then
 			iksen(nb) = CInt(Val(Form1.xpos.Text))
 			ijen(nb) = CInt(Val(Form1.ypos.Text))
 			active(nb) = CInt(Form1.activecheck.CheckState)
@@ -204,7 +204,7 @@ Closeerror:
 	Function displayaction(ByRef nb As Integer)
 		Dim wc As String
 		wc = "display action " & Str(nb)
-		If (nb >= 0 And nb <= TOK_LEFT) Then
+		If (nb >= 0 And nb <= MAXACTIONS) Then
 			Form1.xpos.Text = CStr(iksen(nb))
 			Form1.ypos.Text = CStr(ijen(nb))
 			Form1.activecheck.CheckState = CType(active(nb), System.Windows.Forms.CheckState)
