@@ -44,13 +44,9 @@ Module SlaveMouseCommon
 	Public ranjum(MAXACTIONS) As Integer
 
 	Sub showhelp()
-		Dim vinpt As String
 		Dim crln As String
-		Dim tel As Integer
-		vinpt = ""
 		' Chr(10) is a bare line feed, used to break lines inside the label text.
 		crln = Chr(10)
-		tel = 1
 
 		Form2.Text = "Help"
         Form2.Label2.Text = "Disclaimer:  THIS SOFTWARE COMES 'AS IS'. I CAN NOT BE HELD RESPONSIBLE FOR ANY DAMAGE OR" & " LOSS OF DATA CAUSED BY THIS PRODUCT DIRECTLY OR INDIRECTLY, WHATEVER THE NATURE OF THE DAMAGE."
@@ -160,7 +156,6 @@ Closeerror:
 	''' is running, and it always returns 0.
 	''' </summary>
 	Function bewaaraction(ByRef nb As Integer)
-		Dim wc As String
 		Dim commandocode As Integer
 		If vscrollbewaar Then
 			bewaaraction = 0
@@ -170,7 +165,6 @@ Closeerror:
 			bewaaraction = 0
 			Exit Function
 		End If
-		wc = "bewaar action " & Str(nb)
 		If (nb >= 0 And nb <= MAXACTIONS) Then
 			iksen(nb) = CInt(Val(Form1.xpos.Text))
 			ijen(nb) = CInt(Val(Form1.ypos.Text))
@@ -202,8 +196,6 @@ Closeerror:
 	End Function
 
 	Function displayaction(ByRef nb As Integer)
-		Dim wc As String
-		wc = "display action " & Str(nb)
 		If (nb >= 0 And nb <= MAXACTIONS) Then
 			Form1.xpos.Text = CStr(iksen(nb))
 			Form1.ypos.Text = CStr(ijen(nb))
