@@ -44,14 +44,10 @@ Module SlaveMouseCommon
 	Public ranjum(MAXACTIONS) As Integer
 
 	Sub showhelp()
-		Dim crln As String
-		' Chr(10) is a bare line feed, used to break lines inside the label text.
-		crln = Chr(10)
-
 		Form2.Text = "Help"
         Form2.Label2.Text = "Disclaimer:  THIS SOFTWARE COMES 'AS IS'. I CAN NOT BE HELD RESPONSIBLE FOR ANY DAMAGE OR" & " LOSS OF DATA CAUSED BY THIS PRODUCT DIRECTLY OR INDIRECTLY, WHATEVER THE NATURE OF THE DAMAGE."
         Form2.Label3.Text = " "
-        Form2.Label1.Text = "Program actions by pushing the GET button, then click on desired position." & crln & "Change the time interval between clicks and the mouse action (left click, ... etc)." & crln & "Random means the interval lies in a random value between 1 and the interval chosen." & crln & "Tremble means the mouse makes small random moves in between actions." & crln & "Then change the action number and repeat your choise." & crln & crln & crln
+        Form2.Label1.Text = "Program actions by pushing the GET button, then click on desired position." & vbLf & "Change the time interval between clicks and the mouse action (left click, ... etc)." & vbLf & "Random means the interval lies in a random value between 1 and the interval chosen." & vbLf & "Tremble means the mouse makes small random moves in between actions." & vbLf & "Then change the action number and repeat your choise." & vbLf & vbLf & vbLf
 		' Modal, so the caller waits until the help dialog is closed.
 		Form2.ShowDialog()
 	End Sub
