@@ -63,36 +63,36 @@ Module SlaveMouseCommon
 		'               "Savechecker" first.
 		'Arguments:     Filename  - Name of file to open
 		'---------------------------------------------------------------------------------- 
-		Dim six As Integer
+		Dim filenumber As Integer
 		Dim minputStr As String
 
 		minputStr = ""
 
 		If Filename <> "" Then
 			On Error GoTo OpenError
-			six = FreeFile
-			FileOpen(six, Filename, OpenMode.Input)
+			filenumber = FreeFile
+			FileOpen(filenumber, Filename, OpenMode.Input)
 			Dim i As Integer
 			For i = 0 To 9
 				' The "sep" marker line is read and discarded.
-				Input(six, minputStr)
+				Input(filenumber, minputStr)
 				' The stored slot number is read into the loop counter itself.
-				Input(six, i)
-				Input(six, iksen(i))
-				Input(six, ijen(i))
-				Input(six, active(i))
-				Input(six, possib(i))
-				Input(six, tekst(i))
-				Input(six, interval(i))
-				Input(six, random(i))
-				Input(six, tremble(i))
-				Input(six, ranjum(i))
+				Input(filenumber, i)
+				Input(filenumber, iksen(i))
+				Input(filenumber, ijen(i))
+				Input(filenumber, active(i))
+				Input(filenumber, possib(i))
+				Input(filenumber, tekst(i))
+				Input(filenumber, interval(i))
+				Input(filenumber, random(i))
+				Input(filenumber, tremble(i))
+				Input(filenumber, ranjum(i))
 			Next i
-			FileClose(six)
+			FileClose(filenumber)
 			Exit Sub
 OpenError: 
 			MessageBox.Show("Error encountered while trying to open file, please retry.", "Text Editor", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-			FileClose(six)
+			FileClose(filenumber)
 			Exit Sub
 		End If
 	End Sub
@@ -106,7 +106,7 @@ OpenError:
 		'Name:          CloseFile()
 		'Purpose:       lijkt meer op een SaveFile, dus saveas
 		'--------------------------------------------------------------------------------
-		Dim six As Integer
+		Dim filenumber As Integer
 		Dim tel As Integer
 		On Error GoTo Closeerror
 		If Filename <> "" Then
@@ -118,23 +118,23 @@ OpenError:
 					Exit Sub
 				End If
 			End If
-			six = FreeFile
-			FileOpen(six, Filename, OpenMode.Output)
+			filenumber = FreeFile
+			FileOpen(filenumber, Filename, OpenMode.Output)
 			For tel = 0 To 9
-				PrintLine(six, "sep")
-				PrintLine(six, tel)
-				PrintLine(six, iksen(tel))
-				PrintLine(six, ijen(tel))
-				PrintLine(six, active(tel))
-				PrintLine(six, possib(tel))
+				PrintLine(filenumber, "sep")
+				PrintLine(filenumber, tel)
+				PrintLine(filenumber, iksen(tel))
+				PrintLine(filenumber, ijen(tel))
+				PrintLine(filenumber, active(tel))
+				PrintLine(filenumber, possib(tel))
 				' Input splits at commas, so a text that holds one is written in quotes; other texts stay plain, as a quote inside them would end a quoted one.
-				If InStr(tekst(tel), ",") > 0 Then WriteLine(six, tekst(tel)) Else PrintLine(six, tekst(tel))
-				PrintLine(six, interval(tel))
-				PrintLine(six, random(tel))
-				PrintLine(six, tremble(tel))
-				PrintLine(six, ranjum(tel))
+				If InStr(tekst(tel), ",") > 0 Then WriteLine(filenumber, tekst(tel)) Else PrintLine(filenumber, tekst(tel))
+				PrintLine(filenumber, interval(tel))
+				PrintLine(filenumber, random(tel))
+				PrintLine(filenumber, tremble(tel))
+				PrintLine(filenumber, ranjum(tel))
 			Next tel
-			FileClose(six)
+			FileClose(filenumber)
 			Filename = "Untitled"
 		End If
 		Exit Sub
@@ -143,7 +143,7 @@ Closeerror:
 		' Closing writes what is still pending, so it can raise the same error again; the file is released all the same.
 		On Error GoTo -1
 		On Error Resume Next
-		FileClose(six)
+		FileClose(filenumber)
 		
 	End Sub
 
